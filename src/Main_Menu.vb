@@ -26,6 +26,7 @@ Public Class Main_Menu
 
     Private Sub Main_Menu_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Timer1.Start()
+        Splash.Music()
     End Sub
 
 
