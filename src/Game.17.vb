@@ -293,8 +293,8 @@ Partial Public Class Game
 
 
     Sub UpdateInfo()
-        ' The timer label shows Storage.LevelTime, not the JewelTicks countdown.
-        tbJewelTimer.Text = Storage.LevelTime.ToString
+        ' The timer label shows the level clock as m:s, as GameTimer_Tick does.
+        tbJewelTimer.Text = Storage.TimerMinValue & ":" & Storage.TimerSecValue
         ' Score and Level are numbers assigned to Text through implicit conversion.
         tbScore.Text = Storage.Score
         tbLevel.Text = Storage.Level
@@ -500,8 +500,6 @@ Partial Public Class Game
             If ScoreProgressBar.Value >= 500 Then
                 Storage.Level = Storage.Level + 1
                 ScoreProgressBar.Value = 0
-                ' TimerCheck is called on level-up only for levels 1 to 6. From level 7 on, the
-                ' level changes without it.
                 TimerCheck()
                 Level_Up_Screen.Show()
                 Me.Close()
@@ -556,6 +554,7 @@ Partial Public Class Game
             If ScoreProgressBar.Value >= 12000 Then
                 Storage.Level = Storage.Level + 1
                 ScoreProgressBar.Value = 0
+                TimerCheck()
                 Level_Up_Screen.Show()
                 Me.Close()
             End If
@@ -564,6 +563,7 @@ Partial Public Class Game
             If ScoreProgressBar.Value >= 15000 Then
                 Storage.Level = Storage.Level + 1
                 ScoreProgressBar.Value = 0
+                TimerCheck()
                 Level_Up_Screen.Show()
                 Me.Close()
             End If
@@ -572,6 +572,7 @@ Partial Public Class Game
             If ScoreProgressBar.Value >= 20000 Then
                 Storage.Level = Storage.Level + 1
                 ScoreProgressBar.Value = 0
+                TimerCheck()
                 Level_Up_Screen.Show()
                 Me.Close()
             End If
@@ -580,6 +581,7 @@ Partial Public Class Game
             If ScoreProgressBar.Value >= 22000 Then
                 Storage.Level = Storage.Level + 1
                 ScoreProgressBar.Value = 0
+                TimerCheck()
                 Level_Up_Screen.Show()
                 Me.Close()
             End If
@@ -590,6 +592,7 @@ Partial Public Class Game
             If ScoreProgressBar.Value >= 27000 Then
                 Storage.Level = Storage.Level + 1
                 ScoreProgressBar.Value = 0
+                TimerCheck()
                 Level_Up_Screen.Show()
                 Me.Close()
             End If
@@ -598,6 +601,7 @@ Partial Public Class Game
             If ScoreProgressBar.Value >= 30000 Then
                 Storage.Level = Storage.Level + 1
                 ScoreProgressBar.Value = 0
+                TimerCheck()
                 Level_Up_Screen.Show()
                 Me.Close()
             End If
@@ -606,6 +610,7 @@ Partial Public Class Game
             If ScoreProgressBar.Value >= 33000 Then
                 Storage.Level = Storage.Level + 1
                 ScoreProgressBar.Value = 0
+                TimerCheck()
                 Level_Up_Screen.Show()
                 Me.Close()
             End If
@@ -614,6 +619,7 @@ Partial Public Class Game
             If ScoreProgressBar.Value >= 35000 Then
                 Storage.Level = Storage.Level + 1
                 ScoreProgressBar.Value = 0
+                TimerCheck()
                 Level_Up_Screen.Show()
                 Me.Close()
             End If
@@ -622,6 +628,7 @@ Partial Public Class Game
             If ScoreProgressBar.Value >= 38000 Then
                 Storage.Level = Storage.Level + 1
                 ScoreProgressBar.Value = 0
+                TimerCheck()
                 Level_Up_Screen.Show()
                 Me.Close()
             End If
@@ -630,6 +637,7 @@ Partial Public Class Game
             If ScoreProgressBar.Value >= 40000 Then
                 Storage.Level = Storage.Level + 1
                 ScoreProgressBar.Value = 0
+                TimerCheck()
                 Level_Up_Screen.Show()
                 Me.Close()
             End If
@@ -638,6 +646,7 @@ Partial Public Class Game
             If ScoreProgressBar.Value >= 44000 Then
                 Storage.Level = Storage.Level + 1
                 ScoreProgressBar.Value = 0
+                TimerCheck()
                 Level_Up_Screen.Show()
                 Me.Close()
             End If
@@ -646,6 +655,7 @@ Partial Public Class Game
             If ScoreProgressBar.Value >= 48000 Then
                 Storage.Level = Storage.Level + 1
                 ScoreProgressBar.Value = 0
+                TimerCheck()
                 Level_Up_Screen.Show()
                 Me.Close()
             End If
@@ -654,6 +664,7 @@ Partial Public Class Game
             If ScoreProgressBar.Value >= 51000 Then
                 Storage.Level = Storage.Level + 1
                 ScoreProgressBar.Value = 0
+                TimerCheck()
                 Level_Up_Screen.Show()
                 Me.Close()
             End If
@@ -663,6 +674,7 @@ Partial Public Class Game
             If ScoreProgressBar.Value >= 55000 Then
                 Storage.Level = Storage.Level + 1
                 ScoreProgressBar.Value = 0
+                TimerCheck()
                 Level_Up_Screen.Show()
                 Me.Close()
             End If

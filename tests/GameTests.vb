@@ -1,6 +1,8 @@
 Public Class GameTests
     Private ReadOnly Storage As New Jewel_Master.Storage
     Private ReadOnly Output As New IO.StringWriter
+    ' TimerCheck's minutes on Normal for levels 1 to 20.
+    Private Shared ReadOnly NormalMinutes As Integer() = {4, 4, 4, 9, 9, 9, 11, 11, 11, 17, 17, 17, 21, 21, 21, 29, 29, 29, 39, 59}
 
     Public Sub New()
         Reset()
@@ -18,6 +20,7 @@ Public Class GameTests
         Assert.True(Storage.TimerNormal And Storage.BackgroundMusic And Storage.SoundFX)
         Assert.Equal(1, Storage.Level)
         Assert.Equal("4:59", Storage.TimerMinValue & ":" & Storage.TimerSecValue)
+        Assert.Equal("4:59", game.tbJewelTimer.Text)
         Assert.Contains("Ctlcontrols.play()", Output.ToString())
         Assert.Contains("settings.setMode(loop, True)", Output.ToString())
         Assert.True(game.GameTimer.Enabled And game.JewelTimer.Enabled)
@@ -43,6 +46,8 @@ Public Class GameTests
     <Fact>
     Public Sub AMatchingSlotScoresAndRefillsAndAnyOtherDoesNothing()
         Dim game = ShowGame()
+        Storage.TimerMinValue = 2
+        Storage.TimerSecValue = 7
         For n = 1 To 90
             Dim slot = game.Controls("Jewel_" & n)
             Dim before = slot.BackgroundImage
@@ -54,6 +59,7 @@ Public Class GameTests
             Assert.NotSame(before, slot.BackgroundImage)
         Next
         Assert.Equal(CStr(25 * 90), game.tbScore.Text)
+        Assert.Equal("2:7", game.tbJewelTimer.Text)
         Storage.RandJSlot1 = Storage.BlastJewel Mod 20 + 1
         Dim unchanged = game.Jewel_1.BackgroundImage
         Click(game.Jewel_1)
@@ -149,10 +155,13 @@ Public Class GameTests
     End Sub
 
     <Fact>
-    Public Sub EachLevelsBarEndsAtItsWinningThreshold()
+    Public Sub EachLevelsBarEndsAtItsWinningThresholdAndTheNextLevelGetsItsClock()
+        Storage.TimerNormal = True
         For level = 1 To 20
             Dim game As New Jewel_Master.Game()
             Storage.Level = level
+            Storage.TimerMinValue = 0
+            Storage.TimerSecValue = 30
             game.LevelSystem()
             game.ScoreProgressBar.Value = game.ScoreProgressBar.Maximum - 25
             game.CheckWin()
@@ -160,19 +169,19 @@ Public Class GameTests
             game.ScoreProgressBar.Value += 25
             game.CheckWin()
             Assert.Equal(level + 1, Storage.Level)
+            Assert.Equal(If(level < 20, NormalMinutes(level) & ":59", "0:30"), Storage.TimerMinValue & ":" & Storage.TimerSecValue)
         Next
     End Sub
 
     <Fact>
     Public Sub TimerCheckGivesEachLevelBandItsMinutesAndOffWins()
         Dim game As New Jewel_Master.Game()
-        Dim normal = {4, 4, 4, 9, 9, 9, 11, 11, 11, 17, 17, 17, 21, 21, 21, 29, 29, 29, 39, 59}
         Dim hard = {3, 3, 3, 6, 6, 6, 9, 9, 9, 14, 14, 14, 19, 19, 19, 24, 24, 24, 34, 39}
         For level = 1 To 20
             Storage.Level = level
             Storage.TimerNormal = True
             game.TimerCheck()
-            Assert.Equal(normal(level - 1) & ":59", Storage.TimerMinValue & ":" & Storage.TimerSecValue)
+            Assert.Equal(NormalMinutes(level - 1) & ":59", Storage.TimerMinValue & ":" & Storage.TimerSecValue)
             Storage.TimerNormal = False
             Storage.TimerHard = True
             game.TimerCheck()
