@@ -236,10 +236,9 @@ Partial Public Class Game
 
 
     Private Sub JewelTimer_Tick(sender As Object, e As EventArgs) Handles JewelTimer.Tick
-        ' JewelTicks starts at 0, so the first tick after load switches the target straight away,
-        ' even though LoadAllJewels has just picked one. After that it counts down from 5, so the
-        ' target changes every sixth tick. Example: ticks read 5, 4, 3, 2, 1, and the sixth finds
-        ' 0 and switches.
+        ' JewelTicks starts at 5 and counts down, so the target changes every sixth tick, the first
+        ' six ticks after load. Example: ticks read 5, 4, 3, 2, 1, and the sixth finds 0 and
+        ' switches.
         If JewelTicks = 0 Then
             ' Stopping and starting again restarts the interval, so the next countdown is timed
             ' from this switch.
@@ -491,8 +490,9 @@ Partial Public Class Game
 
     ''' <summary>
     ''' A level ends when the bar reaches that level's threshold. The steps run in order: raise the
-    ''' level, reset the bar, show the level-up screen, then close this form. After level 20 the
-    ''' level becomes 21, which has no entry here or in LevelSystem.
+    ''' level, reset the bar, set the new level's clock (TimerCheck), show the level-up screen, then
+    ''' close this form. After level 20 the level becomes 21, which has no entry here or in
+    ''' LevelSystem.
     ''' </summary>
     Sub CheckWin()
         'LEVEL 1
