@@ -681,9 +681,9 @@ Partial Public Class Game
         End If
     End Sub
     ''' <summary>
-    ''' Handles btnOptions.Click despite its name. It opens Options without pausing either timer.
+    ''' Opens Options without pausing either timer.
     ''' </summary>
-    Private Sub btnMenu_Click(sender As Object, e As EventArgs) Handles btnOptions.Click
+    Private Sub btnOptions_Click(sender As Object, e As EventArgs) Handles btnOptions.Click
         Options.Show()
     End Sub
 

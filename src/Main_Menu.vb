@@ -17,8 +17,8 @@ Public Class Main_Menu
 
     Private Sub Main_Menu_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         Select Case e.KeyValue
-            ' KeyValue 13 is Enter; KeyPreview lets the form see it whatever control has focus.
-            Case 13
+            ' KeyPreview lets the form see Enter whatever control has focus.
+            Case Keys.Enter
                 Game.Show()
                 Me.Close()
         End Select
