@@ -78,7 +78,6 @@ Partial Public Class Game
                 Jewel_59.BackgroundImage = My.Resources.Jewel_20
                 Storage.RandJSlot59 = 20
         End Select
-        Dim b As Integer
     End Sub
     ''' <summary>
     ''' Works like LoadJewel59, but reads Storage.RandJSlot60 and sets the picture in Jewel_60. A
@@ -149,7 +148,6 @@ Partial Public Class Game
                 Jewel_60.BackgroundImage = My.Resources.Jewel_20
                 Storage.RandJSlot60 = 20
         End Select
-        Dim b As Integer
     End Sub
     ''' <summary>
     ''' Works like LoadJewel59, but reads Storage.RandJSlot61 and sets the picture in Jewel_61. A
@@ -218,7 +216,6 @@ Partial Public Class Game
                 Jewel_61.BackgroundImage = My.Resources.Jewel_20
                 Storage.RandJSlot61 = 20
         End Select
-        Dim b As Integer
     End Sub
     ''' <summary>
     ''' Works like LoadJewel59, but reads Storage.RandJSlot62 and sets the picture in Jewel_62. A
@@ -287,7 +284,6 @@ Partial Public Class Game
                 Jewel_62.BackgroundImage = My.Resources.Jewel_20
                 Storage.RandJSlot62 = 20
         End Select
-        Dim b As Integer
     End Sub
     ''' <summary>
     ''' Works like LoadJewel59, but reads Storage.RandJSlot63 and sets the picture in Jewel_63. A
@@ -356,7 +352,6 @@ Partial Public Class Game
                 Jewel_63.BackgroundImage = My.Resources.Jewel_20
                 Storage.RandJSlot63 = 20
         End Select
-        Dim b As Integer
     End Sub
     ''' <summary>
     ''' Works like LoadJewel59, but reads Storage.RandJSlot64 and sets the picture in Jewel_64. A
@@ -425,7 +420,6 @@ Partial Public Class Game
                 Jewel_64.BackgroundImage = My.Resources.Jewel_20
                 Storage.RandJSlot64 = 20
         End Select
-        Dim b As Integer
     End Sub
     ''' <summary>
     ''' Works like LoadJewel59, but reads Storage.RandJSlot65 and sets the picture in Jewel_65. A
@@ -496,7 +490,6 @@ Partial Public Class Game
                 Jewel_65.BackgroundImage = My.Resources.Jewel_20
                 Storage.RandJSlot65 = 20
         End Select
-        Dim b As Integer
     End Sub
 #End Region
 End Class

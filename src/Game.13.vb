@@ -81,7 +81,6 @@ Partial Public Class Game
                 Jewel_73.BackgroundImage = My.Resources.Jewel_20
                 Storage.RandJSlot73 = 20
         End Select
-        Dim ua As Integer
         '--------------- Load Jewel ------------------------------
     End Sub
 
@@ -155,7 +154,6 @@ Partial Public Class Game
                 Jewel_74.BackgroundImage = My.Resources.Jewel_20
                 Storage.RandJSlot74 = 20
         End Select
-        Dim ua As Integer
         '--------------- Load Jewel ------------------------------
     End Sub
 
@@ -229,7 +227,6 @@ Partial Public Class Game
                 Jewel_75.BackgroundImage = My.Resources.Jewel_20
                 Storage.RandJSlot75 = 20
         End Select
-        Dim ua As Integer
         '--------------- Load Jewel ------------------------------
     End Sub
 
@@ -303,7 +300,6 @@ Partial Public Class Game
                 Jewel_76.BackgroundImage = My.Resources.Jewel_20
                 Storage.RandJSlot76 = 20
         End Select
-        Dim ua As Integer
         '--------------- Load Jewel ------------------------------
     End Sub
 
@@ -377,7 +373,6 @@ Partial Public Class Game
                 Jewel_77.BackgroundImage = My.Resources.Jewel_20
                 Storage.RandJSlot77 = 20
         End Select
-        Dim ua As Integer
         '--------------- Load Jewel ------------------------------
     End Sub
 
@@ -450,7 +445,6 @@ Partial Public Class Game
                 Jewel_78.BackgroundImage = My.Resources.Jewel_20
                 Storage.RandJSlot78 = 20
         End Select
-        Dim ua As Integer
         '--------------- Load Jewel ------------------------------
     End Sub
 
@@ -524,7 +518,6 @@ Partial Public Class Game
                 Jewel_79.BackgroundImage = My.Resources.Jewel_20
                 Storage.RandJSlot79 = 20
         End Select
-        Dim ua As Integer
         '--------------- Load Jewel ------------------------------
     End Sub
 #End Region

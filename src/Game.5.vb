@@ -80,7 +80,6 @@ Partial Public Class Game
                 Jewel_17.BackgroundImage = My.Resources.Jewel_20
                 Storage.RandJSlot17 = 20
         End Select
-        Dim ua As Integer
     End Sub
     ''' <summary>
     ''' Uses the same mapping as LoadJewel17, for slot 18 and the Jewel_18 box. Keep the 20 cases in
@@ -152,7 +151,6 @@ Partial Public Class Game
                 Jewel_18.BackgroundImage = My.Resources.Jewel_20
                 Storage.RandJSlot18 = 20
         End Select
-        Dim ua As Integer
     End Sub
 
     ''' <summary>
@@ -224,7 +222,6 @@ Partial Public Class Game
                 Jewel_19.BackgroundImage = My.Resources.Jewel_20
                 Storage.RandJSlot19 = 20
         End Select
-        Dim ua As Integer
     End Sub
 
     ''' <summary>
@@ -296,7 +293,6 @@ Partial Public Class Game
                 Jewel_20.BackgroundImage = My.Resources.Jewel_20
                 Storage.RandJSlot20 = 20
         End Select
-        Dim ua As Integer
     End Sub
 
     ''' <summary>
@@ -368,7 +364,6 @@ Partial Public Class Game
                 Jewel_21.BackgroundImage = My.Resources.Jewel_20
                 Storage.RandJSlot21 = 20
         End Select
-        Dim ua As Integer
     End Sub
 
     ''' <summary>
@@ -441,7 +436,6 @@ Partial Public Class Game
                 Jewel_22.BackgroundImage = My.Resources.Jewel_20
                 Storage.RandJSlot22 = 20
         End Select
-        Dim ua As Integer
     End Sub
 
     ''' <summary>
@@ -514,6 +508,5 @@ Partial Public Class Game
                 Jewel_23.BackgroundImage = My.Resources.Jewel_20
                 Storage.RandJSlot23 = 20
         End Select
-        Dim ua As Integer
     End Sub
 End Class
