@@ -52,5 +52,52 @@ Partial Class Game
     Friend WithEvents Jewel_50 As System.Windows.Forms.PictureBox
     Friend WithEvents Jewel_49 As System.Windows.Forms.PictureBox
     Friend WithEvents Jewel_48 As System.Windows.Forms.PictureBox
-
+    Friend WithEvents Jewel_47 As System.Windows.Forms.PictureBox
+    Friend WithEvents Jewel_46 As System.Windows.Forms.PictureBox
+    Friend WithEvents Jewel_45 As System.Windows.Forms.PictureBox
+    Friend WithEvents Jewel_44 As System.Windows.Forms.PictureBox
+    Friend WithEvents Jewel_43 As System.Windows.Forms.PictureBox
+    Friend WithEvents Jewel_42 As System.Windows.Forms.PictureBox
+    Friend WithEvents Jewel_41 As System.Windows.Forms.PictureBox
+    Friend WithEvents Jewel_60 As System.Windows.Forms.PictureBox
+    Friend WithEvents Jewel_59 As System.Windows.Forms.PictureBox
+    Friend WithEvents Jewel_58 As System.Windows.Forms.PictureBox
+    Friend WithEvents Jewel_57 As System.Windows.Forms.PictureBox
+    Friend WithEvents Jewel_56 As System.Windows.Forms.PictureBox
+    Friend WithEvents Jewel_55 As System.Windows.Forms.PictureBox
+    Friend WithEvents Jewel_54 As System.Windows.Forms.PictureBox
+    Friend WithEvents Jewel_53 As System.Windows.Forms.PictureBox
+    Friend WithEvents Jewel_52 As System.Windows.Forms.PictureBox
+    Friend WithEvents Jewel_51 As System.Windows.Forms.PictureBox
+    Friend WithEvents Jewel_70 As System.Windows.Forms.PictureBox
+    Friend WithEvents Jewel_69 As System.Windows.Forms.PictureBox
+    Friend WithEvents Jewel_68 As System.Windows.Forms.PictureBox
+    Friend WithEvents Jewel_67 As System.Windows.Forms.PictureBox
+    Friend WithEvents Jewel_66 As System.Windows.Forms.PictureBox
+    Friend WithEvents Jewel_65 As System.Windows.Forms.PictureBox
+    Friend WithEvents Jewel_64 As System.Windows.Forms.PictureBox
+    Friend WithEvents Jewel_63 As System.Windows.Forms.PictureBox
+    Friend WithEvents Jewel_62 As System.Windows.Forms.PictureBox
+    Friend WithEvents Jewel_61 As System.Windows.Forms.PictureBox
+    Friend WithEvents Jewel_80 As System.Windows.Forms.PictureBox
+    Friend WithEvents Jewel_79 As System.Windows.Forms.PictureBox
+    Friend WithEvents Jewel_78 As System.Windows.Forms.PictureBox
+    Friend WithEvents Jewel_77 As System.Windows.Forms.PictureBox
+    Friend WithEvents Jewel_76 As System.Windows.Forms.PictureBox
+    Friend WithEvents Jewel_75 As System.Windows.Forms.PictureBox
+    Friend WithEvents Jewel_74 As System.Windows.Forms.PictureBox
+    Friend WithEvents Jewel_73 As System.Windows.Forms.PictureBox
+    Friend WithEvents Jewel_72 As System.Windows.Forms.PictureBox
+    Friend WithEvents Jewel_71 As System.Windows.Forms.PictureBox
+    Friend WithEvents Jewel_90 As System.Windows.Forms.PictureBox
+    Friend WithEvents Jewel_89 As System.Windows.Forms.PictureBox
+    Friend WithEvents Jewel_88 As System.Windows.Forms.PictureBox
+    Friend WithEvents Jewel_87 As System.Windows.Forms.PictureBox
+    Friend WithEvents Jewel_86 As System.Windows.Forms.PictureBox
+    Friend WithEvents Jewel_85 As System.Windows.Forms.PictureBox
+    Friend WithEvents Jewel_84 As System.Windows.Forms.PictureBox
+    Friend WithEvents Jewel_83 As System.Windows.Forms.PictureBox
+    Friend WithEvents Jewel_82 As System.Windows.Forms.PictureBox
+    Friend WithEvents Jewel_81 As System.Windows.Forms.PictureBox
+    Friend WithEvents AxWindowsMediaPlayer1 As AxWMPLib.AxWindowsMediaPlayer
 End Class
