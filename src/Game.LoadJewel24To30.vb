@@ -1,10 +1,6 @@
 Partial Public Class Game
     Inherits System.Windows.Forms.Form
 
-#Region "Designer Variables"
-
-#End Region
-
     ''' <summary>
     ''' Shows the jewel picture for slot 24 from Storage.RandJSlot24. The stored number is the jewel
     ''' type, and type k always gets the resource Jewel_k, so two slots holding the same number show
